@@ -743,9 +743,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub l1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles l1.SelectedIndexChanged
-        l2.SelectedItem = l1.SelectedItem
-        l3.SelectedItem = l1.SelectedItem
-        l4.SelectedItem = l1.SelectedItem
+        l2.SelectedIndex = l1.SelectedIndex
+        l3.SelectedIndex = l1.SelectedIndex
+        l4.SelectedIndex = l1.SelectedIndex
 
     End Sub
 
