@@ -2,15 +2,16 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' What the tests share: a working folder holding a copy of biblio.txt, time for Timer1 to tick,
-''' and the closing of the message boxes that a click opens.
+''' What the tests share: a working folder holding biblio.txt, time for Timer1 to tick, the
+''' closing of the message boxes that a click opens, and the mouse on the profile picture.
 ''' </summary>
 Module Outils
 
-    Function Ouvrir(Optional ByVal licence As String = Nothing) As Form1
+    ''' <summary>Shows Form1 in a new working folder holding biblio.txt (src/'s unless given) and rearprog.sto if given.</summary>
+    Function Ouvrir(Optional ByVal biblio As String = Nothing, Optional ByVal licence As String = Nothing) As Form1
         Dim dossier As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(dossier)
-        File.Copy(Bibliotheque(), Path.Combine(dossier, "biblio.txt"))
+        File.WriteAllText(Path.Combine(dossier, "biblio.txt"), If(biblio, File.ReadAllText(Bibliotheque())))
         If licence IsNot Nothing Then File.WriteAllText(Path.Combine(dossier, "rearprog.sto"), licence)
         Directory.SetCurrentDirectory(dossier)
         Dim f As New Form1
@@ -59,6 +60,16 @@ Module Outils
     Sub Declencher(ByVal c As Control, ByVal methode As String, ByVal e As EventArgs)
         c.GetType().GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
+
+    ''' <summary>Presses the mouse on the profile picture at x.</summary>
+    Sub Choisir(ByVal f As Form1, ByVal x As Integer)
+        Declencher(f.choix, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, x, 50, 0))
+        Attendre()
+    End Sub
+
+    Function Textes(ByVal l As ListBox) As String()
+        Return l.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray()
+    End Function
 
     ''' <summary>The number at the start of a label, whatever the decimal mark.</summary>
     Function Nombre(ByVal texte As String) As Double
