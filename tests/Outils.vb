@@ -25,8 +25,8 @@ Module Outils
         Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "biblio.txt")
     End Function
 
-    Sub Attendre(Optional ByVal ms As Integer = 300)
-        Dim fin As Date = Date.Now.AddMilliseconds(ms)
+    Sub Attendre()
+        Dim fin As Date = Date.Now.AddMilliseconds(300)
         Do While Date.Now < fin
             Application.DoEvents()
             Threading.Thread.Sleep(10)
