@@ -18,8 +18,10 @@ Partial Public Class Form1
         Dim b(200, 2) As String
         Dim c(200, 2) As String
         a = list1.Items.Count
-        ' With an empty list1, ListBox1 and ListBox2 keep their previous contents.
+        ' An empty list1 leaves ListBox1 and ListBox2 empty.
         If a = 0 Then
+            ListBox1.Items.Clear()
+            ListBox2.Items.Clear()
             Exit Sub
         End If
         Do While i < a

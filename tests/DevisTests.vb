@@ -60,6 +60,14 @@ Public Class DevisTests
         Assert.Equal(0.46, Nombre(f.TextBox1.Text), 2)
         Assert.Equal({"Sect Rond 20 - Acier", "Sect Rect 40 * 20 - Acier"}, Textes(f.ListBox1))
         Assert.Equal({"50", "30"}, Textes(f.ListBox2))
+
+        ' Deleting the last lines empties the quote and the order alike.
+        For i As Integer = 1 To 2
+            f.l1.SelectedIndex = 0
+            f.MenuItem1.PerformClick()
+            Attendre()
+        Next
+        Assert.Equal({0, 0, 0, 0, 0, 0, 0, 0}, {f.l1.Items.Count, f.l2.Items.Count, f.l3.Items.Count, f.l4.Items.Count, f.list1.Items.Count, f.list2.Items.Count, f.ListBox1.Items.Count, f.ListBox2.Items.Count})
         f.Close()
     End Sub
 
