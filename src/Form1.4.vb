@@ -13,10 +13,10 @@ Partial Public Class Form1
     Private Sub rangemat()
         Dim a As Short
         Dim i, n As Short
-        ' Rows go up to index 200, so list1 and list2 can fill at most 201 rows. Flag 1 means
-        ' pending and 2 means already merged.
-        Dim b(200, 2) As String
-        Dim c(200, 2) As String
+        ' b holds the rows of list1 and list2 and one empty row after them; c one more, as an
+        ' empty row ends the output. Flag 1 means pending and 2 means already merged.
+        Dim b(list1.Items.Count, 2) As String
+        Dim c(list1.Items.Count + 1, 2) As String
         a = list1.Items.Count
         ' An empty list1 leaves ListBox1 and ListBox2 empty.
         If a = 0 Then
@@ -58,19 +58,10 @@ Partial Public Class Form1
                 d = d + 1
                 c(d, 0) = 1
                 n = n + 1
-                ' Each test steps past one row already merged into an earlier total. Eleven such
-                ' rows in a row can be passed over here.
-                If Val(b(n, 0)) = 2 Then n = n + 1
-                If Val(b(n, 0)) = 2 Then n = n + 1
-                If Val(b(n, 0)) = 2 Then n = n + 1
-                If Val(b(n, 0)) = 2 Then n = n + 1
-                If Val(b(n, 0)) = 2 Then n = n + 1
-                If Val(b(n, 0)) = 2 Then n = n + 1
-                If Val(b(n, 0)) = 2 Then n = n + 1
-                If Val(b(n, 0)) = 2 Then n = n + 1
-                If Val(b(n, 0)) = 2 Then n = n + 1
-                If Val(b(n, 0)) = 2 Then n = n + 1
-                If Val(b(n, 0)) = 2 Then n = n + 1
+                ' Steps past every row already merged into an earlier total.
+                Do While Val(b(n, 0)) = 2
+                    n = n + 1
+                Loop
                 e = n + 1
                 If b(n, 1) <> "" Then
                     b(n, 0) = 2

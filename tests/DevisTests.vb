@@ -44,6 +44,23 @@ Public Class DevisTests
     End Sub
 
     <Fact>
+    Sub La_commande_passe_les_lignes_deja_regroupees_meme_plus_de_onze_de_suite()
+        Dim f As Form1 = Ouvrir()
+        f.rec1.Value = 40 : f.rec2.Value = 20 : f.rec3.Value = 100
+        Attendre()
+        ' A rectangle, a round, then twelve rectangles that the first group takes; Valider adds one more.
+        f.list1.Items.Add("Sect Rect 40 * 20 - Acier") : f.list2.Items.Add("100")
+        f.list1.Items.Add("Sect Rond 20 - Acier") : f.list2.Items.Add("50")
+        For i As Integer = 1 To 12
+            f.list1.Items.Add("Sect Rect 40 * 20 - Acier") : f.list2.Items.Add("10")
+        Next
+        f.Button4.PerformClick()
+        Assert.Equal({"Sect Rect 40 * 20 - Acier", "Sect Rond 20 - Acier"}, Textes(f.ListBox1))
+        Assert.Equal({"320", "50"}, Textes(f.ListBox2))
+        f.Close()
+    End Sub
+
+    <Fact>
     Sub Supprimer_retire_la_ligne_choisie_de_toutes_les_listes()
         Dim f As Form1 = Ouvrir()
         TroisLignes(f)
