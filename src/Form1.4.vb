@@ -155,6 +155,10 @@ Partial Public Class Form1
         ' TextBox1 is printed as given, so it must already hold the total.
         e.Graphics.DrawString(TextBox1.Text & " €", cc, br, f.X + c, f.Y)
         e.Graphics.DrawString("Total :", cc, br, f.X + b, f.Y)
+        bb.Dispose()
+        cc.Dispose()
+        cr.Dispose()
+        br.Dispose()
 
     End Sub
 
@@ -216,6 +220,10 @@ Partial Public Class Form1
         e.Graphics.DrawLine(cr, f.X - 10, ddd, f.X - 10, ddd + ((n + 1) * 40))
         e.Graphics.DrawLine(cr, f.X + a - 10, ddd, f.X + a - 10, ddd + ((n + 1) * 40))
         e.Graphics.DrawLine(cr, f.X + b, ddd, f.X + b, ddd + ((n + 1) * 40))
+        bb.Dispose()
+        cc.Dispose()
+        cr.Dispose()
+        br.Dispose()
     End Sub
 
     Private Sub PictureBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox14.Click
