@@ -279,6 +279,7 @@ Partial Public Class Form1
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
+        nfichiers = 0
         lectureespe()
 
     End Sub

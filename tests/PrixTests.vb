@@ -32,6 +32,18 @@ Public Class PrixTests
     End Sub
 
     <Fact>
+    Sub Relire_puis_enregistrer_garde_chaque_matiere_une_fois()
+        Dim f As Form1 = Ouvrir()
+        Dim avant As String() = File.ReadAllLines("biblio.txt")
+        ' The hidden "lecture" and "enregistrer" buttons.
+        Declencher(f.Button3, "OnClick", EventArgs.Empty)
+        Declencher(f.Button2, "OnClick", EventArgs.Empty)
+        Dim apres As String() = File.ReadAllLines("biblio.txt").Where(Function(l) l <> "").ToArray()
+        Assert.Equal(avant.Select(Function(l) Champs(l)(0)), apres.Select(Function(l) Champs(l)(0)))
+        f.Close()
+    End Sub
+
+    <Fact>
     Sub Modifier_prix_est_refuse_sans_licence()
         Dim f As Form1 = Ouvrir()
         Assert.Equal({"Cet option n'est pas valable sans licence"}, Messages(Sub() f.Button6.PerformClick()))
