@@ -192,7 +192,7 @@ Partial Public Class Form1
         ' directory.
         varentrée = System.IO.File.OpenRead(chemin)
         Dim flux As StreamReader
-        flux = New StreamReader(varentrée, System.Text.Encoding.ASCII)
+        flux = New StreamReader(varentrée, System.Text.Encoding.Default)
         flux.BaseStream.Seek(0, SeekOrigin.Begin)
         While flux.Peek() > -1
             Dim bidon As String = CStr(CStr(flux.Peek()))

@@ -7,11 +7,11 @@
 ''' </summary>
 Module Outils
 
-    ''' <summary>Shows Form1 in a new working folder holding biblio.txt (src/'s unless given) and rearprog.sto if given.</summary>
+    ''' <summary>Shows Form1 in a new working folder holding biblio.txt (src/'s unless given, in the default code page) and rearprog.sto if given.</summary>
     Function Ouvrir(Optional ByVal biblio As String = Nothing, Optional ByVal licence As String = Nothing) As Form1
         Dim dossier As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(dossier)
-        File.WriteAllText(Path.Combine(dossier, "biblio.txt"), If(biblio, File.ReadAllText(Bibliotheque())))
+        File.WriteAllBytes(Path.Combine(dossier, "biblio.txt"), System.Text.Encoding.Default.GetBytes(If(biblio, File.ReadAllText(Bibliotheque()))))
         If licence IsNot Nothing Then File.WriteAllText(Path.Combine(dossier, "rearprog.sto"), licence)
         Directory.SetCurrentDirectory(dossier)
         Dim f As New Form1
