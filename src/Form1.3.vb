@@ -529,7 +529,7 @@ Partial Public Class Form1
         Label16.Text = trec3.Value
 
         labeltype.Text = "Tube Rect " + t1 + " * " + t2b + " ep " + t2
-        trec4.Maximum = (trec1.Value / 2)
+        trec4.Maximum = (Math.Min(trec1.Value, trec2.Value) / 2)
 
         'calcul de la matière vraie
         mata = ((trec1.Value * trec2.Value * trec5.Value) / 1000000) * trec3.Value

@@ -46,7 +46,8 @@ Public Class CalculTests
         Choisir(f, 40)
         f.trec1.Value = 40 : f.trec2.Value = 20 : f.trec4.Value = 2 : f.trec5.Value = 1000 : f.trec3.Value = 1
         Attendre()
-        Assert.Equal(20D, f.trec4.Maximum)
+        ' The wall is at most half the smaller side.
+        Assert.Equal(10D, f.trec4.Maximum)
         ' (40 x 20 - 36 x 16) x 1000 = 0.224 dm3
         Verifier(f, 1.7584, 1.9, 3.34)
     End Sub
