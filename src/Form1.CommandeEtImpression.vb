@@ -1,10 +1,5 @@
 Imports System.IO
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
-#Region " Windows Form Designer generated code "
-
-#End Region
 
     ''' <summary>
     ''' Merges rows of list1 and list2 with the same text in list1, summing their list2 values, into

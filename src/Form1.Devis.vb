@@ -1,6 +1,5 @@
 Imports System.IO
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     Private Sub choix_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles choix.MouseDown
         cerbox.Visible = False

@@ -1,7 +1,3 @@
-Imports System.Data.OleDb
-Imports System.Drawing.Printing
-Imports Microsoft.VisualBasic
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
