@@ -25,15 +25,13 @@ Partial Public Class Form1
             b(i, 2) = CType(list2.Items(i), String)
             i = i + 1
         Loop
-        Dim m As Short
-        m = 0
         ' Row 0 always starts the first group, so it is marked merged at once.
-        b(m, 0) = 2
+        b(0, 0) = 2
         Dim d, e As Short
         Dim g As Short
         c(d, 0) = 1
-        c(d, 1) = b(m, 1)
-        c(d, 2) = b(m, 2)
+        c(d, 1) = b(0, 1)
+        c(d, 2) = b(0, 2)
         e = 1
         n = 0
         Do While n < a
@@ -173,7 +171,7 @@ Partial Public Class Form1
         Dim cc As Font = New Font(FontFamily.GenericSerif, 15, FontStyle.Regular, GraphicsUnit.Pixel)
         Dim cr As Pen = New Pen(Color.Black)
         Dim br As SolidBrush = New SolidBrush(Color.Black)
-        Dim a, b, d, ddd As Short
+        Dim a, b, ddd As Short
         Dim j As String
         a = 390 'longueur des colonnes
         b = 600

@@ -65,8 +65,6 @@ Partial Public Class Form1
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
     Friend WithEvents ListBox2 As System.Windows.Forms.ListBox
     Friend WithEvents Printdevis As System.Drawing.Printing.PrintDocument
-    Friend WithEvents PrintPreview As System.Windows.Forms.PrintPreviewDialog
-    Friend WithEvents PrintPreview2 As System.Windows.Forms.PrintPreviewDialog
     Friend WithEvents PictureBox13 As System.Windows.Forms.PictureBox
     Friend WithEvents PrintPreview3 As System.Windows.Forms.PrintPreviewDialog
     Friend WithEvents Printcommat As System.Drawing.Printing.PrintDocument

@@ -78,7 +78,6 @@ Partial Public Class Form1
 
 
 
-        sl = ControlChars.CrLf
         ' Every round and hollow round weight uses this value of pi.
         pi = 3.14
         recbox.Left = 8
@@ -102,7 +101,6 @@ Partial Public Class Form1
         tubcir.Visible = False
         tubrec.Visible = False
 
-        mode = 0
         ' From here on each tick recomputes the current profile and the price, so the results
         ' follow every input change.
         Timer1.Enabled = True
@@ -187,23 +185,19 @@ Partial Public Class Form1
         Dim sl As String = ControlChars.CrLf
 
         Dim varentrée As System.IO.Stream
-        ' OpenRead throws if biblio.txt is missing, so the file must exist next to the working
+        ' OpenRead throws if biblio.txt is missing, so the file must exist in the working
         ' directory.
         varentrée = System.IO.File.OpenRead(chemin)
         Dim flux As StreamReader
         flux = New StreamReader(varentrée, System.Text.Encoding.Default)
         flux.BaseStream.Seek(0, SeekOrigin.Begin)
         While flux.Peek() > -1
-            Dim bidon As String = CStr(CStr(flux.Peek()))
             lecture = flux.ReadLine()
             ' Val only reads a dot as the decimal mark, so commas are turned into dots before
             ' parsing.
             lecture = Replace(lecture, ",", ".")
             lecture = Replace(lecture, sl, "") 'enleve ce qu'il y a en trop
             lecture = Trim(lecture)
-            If Not lecture = "" Then
-                fich = fich & lecture & sl
-            End If
 
             ' Reading stops at the first blank line, and any lines after it are ignored.
             If (Trim(lecture) = "") Then Exit While
@@ -293,8 +287,8 @@ Partial Public Class Form1
         densiteerenvoie = fichprix(MatiereBox.SelectedIndex, 6)
     End Function
     Private Sub calculrec()
-        Dim mata, tatie, tatie2 As Single
-        Dim a, b, c, d As String
+        Dim mata, tatie As Single
+        Dim a, b, c As String
 
 
         a = rec1.Value
@@ -337,8 +331,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub calculcir()
-        Dim mata, tatie, tr1, tatie2 As Single
-        Dim a, b, c, d As String
+        Dim mata, tatie, tr1 As Single
+        Dim a, b, d As String
 
         a = cir1.Value
 
@@ -366,9 +360,9 @@ Partial Public Class Form1
 
     Private Sub calculhex()
 
-        Dim conv, mata, tatie, tatie2 As Single
-        Dim a, b, c, d As String
-        Dim tr1, tr2 As Single
+        Dim conv, mata, tatie As Single
+        Dim a, b, c As String
+        Dim tr1 As Single
         ' conv converts degrees to radians for Math.Tan.
         conv = 0.017453292
 
@@ -406,9 +400,9 @@ Partial Public Class Form1
     End Sub
     Private Sub calculhextub()
 
-        Dim conv, mata, tatie, tatie2, mata1, mata2 As Single
-        Dim a, b, c, d, t1, t2 As String
-        Dim tr1, tr2 As Single
+        Dim conv, mata, tatie, mata1, mata2 As Single
+        Dim b, c, t1, t2 As String
+        Dim tr1 As Single
         conv = 0.017453292
 
 
@@ -459,8 +453,8 @@ Partial Public Class Form1
     End Sub
     Private Sub calculcirtub()
 
-        Dim conv, mata, tatie, mata1, tatie2, tr1, mata2 As Single
-        Dim a, b, c, d, s1, s2 As String
+        Dim mata, tatie, mata1, tr1, mata2 As Single
+        Dim a, b, s1, s2 As String
 
         s1 = tcir1.Value
         s2 = tcir4.Value
@@ -503,9 +497,8 @@ Partial Public Class Form1
     End Sub
     Private Sub calculrectub()
 
-        Dim mata, tatie, thex1, tatie2, tatie3, mata1 As Single
-        Dim a, a1, b, c, d, t1, t2, t2b, t3 As String
-        Dim tr1, tr2 As Single
+        Dim mata, tatie, mata1 As Single
+        Dim a, b, t1, t2, t2b As String
         t1 = trec1.Value
         t2 = trec4.Value
         t2b = trec2.Value
@@ -537,7 +530,7 @@ Partial Public Class Form1
 
         ' The wall comes off both sides of each outer dimension. For example, 40 x 20, wall 2,
         ' length 1000 gives 800000 - 36 * 16 * 1000 = 224000 mm3, or 0.224 dm3.
-        mata1 = (CSng(trec1.Value) - tatie) * (trec2.Value - tatie) * trec5.Value / 1000000 * trec3.Value
+        mata1 = (trec1.Value - tatie) * (trec2.Value - tatie) * trec5.Value / 1000000 * trec3.Value
         mata = mata - mata1
         kgvrai.Text = (mata * densiteerenvoie)
 

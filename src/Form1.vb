@@ -17,17 +17,8 @@ Partial Public Class Form1
     ''' 101 rows of 2 strings (0 to 100 by 0 to 1), the same row range as fichprix.
     ''' </summary>
     Friend nomprix(100, 1) As String
-    ''' <summary>
-    ''' 101 rows of 3 values (0 to 100 by 0 to 2). Index 101 or column 3 throws
-    ''' IndexOutOfRangeException.
-    ''' </summary>
-    Private commandmat(100, 2) As Single
     Friend change As Short
-    Private fich As String
-    Private mode As Short
-    Private matierecourante As String
     Private stoplicen As Short
-    Private sl As String
     ''' <summary>
     ''' Single keeps about seven significant digits, which limits the precision of any result
     ''' computed from this value.
