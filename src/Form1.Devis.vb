@@ -287,7 +287,7 @@ Partial Public Class Form1
         densiteerenvoie = fichprix(MatiereBox.SelectedIndex, 6)
     End Function
     Private Sub calculrec()
-        Dim mata, tatie As Single
+        Dim volume, longueur As Single
         Dim a, b, c As String
 
 
@@ -316,22 +316,22 @@ Partial Public Class Form1
 
         ' Dimensions are in mm, and dividing by 1,000,000 gives dm3, which matches the density
         ' unit. For example, 40 x 20 x 1000 with 2 pieces gives 1.6 dm3, or 12.56 kg at 7.85.
-        mata = ((rec1.Value * rec2.Value * rec3.Value) / 1000000) * Nrec.Value
+        volume = ((rec1.Value * rec2.Value * rec3.Value) / 1000000) * Nrec.Value
 
-        tatie = Nrec.Value * rec3.Value
-        longueurmat.Text = tatie
+        longueur = Nrec.Value * rec3.Value
+        longueurmat.Text = longueur
 
         ' kgvrai keeps the unrounded weight for the price. Label2 only shows the weight rounded to
         ' 4 places.
-        kgvrai.Text = (mata * densiteerenvoie)
-        Label2.Text = Math.Round(mata * densiteerenvoie, 4)
+        kgvrai.Text = (volume * densiteerenvoie)
+        Label2.Text = Math.Round(volume * densiteerenvoie, 4)
         Label2.Text += " Kg"
 
 
     End Sub
 
     Private Sub calculcir()
-        Dim mata, tatie, tr1 As Single
+        Dim volume, longueur, rayon As Single
         Dim a, b, d As String
 
         a = cir1.Value
@@ -346,23 +346,23 @@ Partial Public Class Form1
         Label16.Text = cir3.Value
 
         labeltype.Text = "Sect Rond " + a
-        tatie = cir2.Value * cir3.Value
-        longueurmat.Text = tatie
-        tr1 = cir1.Value / 2
+        longueur = cir2.Value * cir3.Value
+        longueurmat.Text = longueur
+        rayon = cir1.Value / 2
         ' For example, Ø20 x 1000 gives 3.14 * 100 * 1000 = 314000 mm3, or 0.314 dm3 per piece.
-        mata = pi * (tr1 * tr1) * (cir2.Value)
-        mata = ((mata) / 1000000) * cir3.Value
+        volume = pi * (rayon * rayon) * (cir2.Value)
+        volume = ((volume) / 1000000) * cir3.Value
 
-        kgvrai.Text = (mata * densiteerenvoie)
-        Label2.Text = Math.Round(mata * densiteerenvoie, 4)
+        kgvrai.Text = (volume * densiteerenvoie)
+        Label2.Text = Math.Round(volume * densiteerenvoie, 4)
         Label2.Text += " Kg"
     End Sub
 
     Private Sub calculhex()
 
-        Dim conv, mata, tatie As Single
+        Dim conv, volume, longueur As Single
         Dim a, b, c As String
-        Dim tr1 As Single
+        Dim rayon As Single
         ' conv converts degrees to radians for Math.Tan.
         conv = 0.017453292
 
@@ -381,28 +381,28 @@ Partial Public Class Form1
 
         labeltype.Text = "Sect Hex " + a
 
-        tr1 = hex1.Value / 2
-        mata = tr1 * Math.Tan(30 * conv)
-        ' The hexagon area is 6 triangles of half-width tr1 and height tr1 * tan 30°. For example,
-        ' 20 across flats gives 10 * 5.7735 * 6 ≈ 346.4 mm2.
-        mata = (tr1) * (mata) * 6 * (hex2.Value)
-        mata = mata / 1000000 * hex3.Value
+        rayon = hex1.Value / 2
+        volume = rayon * Math.Tan(30 * conv)
+        ' The hexagon area is 6 triangles of half-width rayon and height rayon * tan 30°. For
+        ' example, 20 across flats gives 10 * 5.7735 * 6 ≈ 346.4 mm2.
+        volume = (rayon) * (volume) * 6 * (hex2.Value)
+        volume = volume / 1000000 * hex3.Value
 
 
-        kgvrai.Text = (mata * densiteerenvoie)
+        kgvrai.Text = (volume * densiteerenvoie)
 
-        Label2.Text = Math.Round(mata * densiteerenvoie, 4)
+        Label2.Text = Math.Round(volume * densiteerenvoie, 4)
         Label2.Text += " Kg"
-        tatie = hex2.Value * hex3.Value
+        longueur = hex2.Value * hex3.Value
 
-        longueurmat.Text = tatie
+        longueurmat.Text = longueur
 
     End Sub
     Private Sub calculhextub()
 
-        Dim conv, mata, tatie, mata1, mata2 As Single
+        Dim conv, volume, longueur, volumeext, volumeint As Single
         Dim b, c, t1, t2 As String
-        Dim tr1 As Single
+        Dim rayon As Single
         conv = 0.017453292
 
 
@@ -429,31 +429,31 @@ Partial Public Class Form1
 
         'secteur exterieur
         '##########################################################################################
-        tr1 = thex1.Value / 2
-        mata = tr1 * Math.Tan(30 * conv)
-        mata = (tr1) * (mata) * 6 * (thex2.Value)
-        mata1 = mata / 1000000 * thex3.Value
+        rayon = thex1.Value / 2
+        volume = rayon * Math.Tan(30 * conv)
+        volume = (rayon) * (volume) * 6 * (thex2.Value)
+        volumeext = volume / 1000000 * thex3.Value
         'secteur intérieur
         '##########################################################################################
-        tr1 = (thex1.Value / 2) - thex4.Value
-        mata = tr1 * Math.Tan(30 * conv)
-        mata = (tr1) * (mata) * 6 * (thex2.Value)
-        mata2 = mata / 1000000 * thex3.Value
+        rayon = (thex1.Value / 2) - thex4.Value
+        volume = rayon * Math.Tan(30 * conv)
+        volume = (rayon) * (volume) * 6 * (thex2.Value)
+        volumeint = volume / 1000000 * thex3.Value
 
-        mata = mata1 - mata2
+        volume = volumeext - volumeint
 
-        kgvrai.Text = (mata * densiteerenvoie)
+        kgvrai.Text = (volume * densiteerenvoie)
 
-        Label2.Text = Math.Round(mata * densiteerenvoie, 4)
+        Label2.Text = Math.Round(volume * densiteerenvoie, 4)
         Label2.Text += " Kg"
 
-        tatie = thex2.Value * thex3.Value
-        longueurmat.Text = tatie
+        longueur = thex2.Value * thex3.Value
+        longueurmat.Text = longueur
 
     End Sub
     Private Sub calculcirtub()
 
-        Dim mata, tatie, mata1, tr1, mata2 As Single
+        Dim volume, longueur, volumeext, rayon, volumeint As Single
         Dim a, b, s1, s2 As String
 
         s1 = tcir1.Value
@@ -476,28 +476,28 @@ Partial Public Class Form1
         tcir4.Maximum = tcir1.Value / 2
 
         'calcul du kg
-        tr1 = tcir1.Value / 2
-        mata = pi * (tr1 * tr1) * (tcir2.Value)
-        mata1 = mata / 1000000 * tcir3.Value
+        rayon = tcir1.Value / 2
+        volume = pi * (rayon * rayon) * (tcir2.Value)
+        volumeext = volume / 1000000 * tcir3.Value
 
         ' The inner radius is the outer radius minus the wall.
-        tr1 = tr1 - tcir4.Value
-        mata = pi * (tr1 * tr1) * (tcir2.Value)
-        mata2 = mata / 1000000 * tcir3.Value
+        rayon = rayon - tcir4.Value
+        volume = pi * (rayon * rayon) * (tcir2.Value)
+        volumeint = volume / 1000000 * tcir3.Value
 
-        mata = mata1 - mata2
-        kgvrai.Text = (mata * densiteerenvoie)
+        volume = volumeext - volumeint
+        kgvrai.Text = (volume * densiteerenvoie)
 
-        Label2.Text = Math.Round(mata * densiteerenvoie, 4)
+        Label2.Text = Math.Round(volume * densiteerenvoie, 4)
         Label2.Text += " Kg"
 
-        tatie = tcir2.Value * tcir3.Value
-        longueurmat.Text = tatie
+        longueur = tcir2.Value * tcir3.Value
+        longueurmat.Text = longueur
 
     End Sub
     Private Sub calculrectub()
 
-        Dim mata, tatie, mata1 As Single
+        Dim volume, longueur, epaisseurs, volumeint As Single
         Dim a, b, t1, t2, t2b As String
         t1 = trec1.Value
         t2 = trec4.Value
@@ -524,22 +524,22 @@ Partial Public Class Form1
         trec4.Maximum = (Math.Min(trec1.Value, trec2.Value) / 2)
 
         'calcul de la matière vraie
-        mata = ((trec1.Value * trec2.Value * trec5.Value) / 1000000) * trec3.Value
+        volume = ((trec1.Value * trec2.Value * trec5.Value) / 1000000) * trec3.Value
 
-        tatie = trec4.Value * 2
+        epaisseurs = trec4.Value * 2
 
         ' The wall comes off both sides of each outer dimension. For example, 40 x 20, wall 2,
         ' length 1000 gives 800000 - 36 * 16 * 1000 = 224000 mm3, or 0.224 dm3.
-        mata1 = (trec1.Value - tatie) * (trec2.Value - tatie) * trec5.Value / 1000000 * trec3.Value
-        mata = mata - mata1
-        kgvrai.Text = (mata * densiteerenvoie)
+        volumeint = (trec1.Value - epaisseurs) * (trec2.Value - epaisseurs) * trec5.Value / 1000000 * trec3.Value
+        volume = volume - volumeint
+        kgvrai.Text = (volume * densiteerenvoie)
 
-        Label2.Text = Math.Round(mata * densiteerenvoie, 4)
+        Label2.Text = Math.Round(volume * densiteerenvoie, 4)
         Label2.Text += " Kg"
 
 
-        tatie = trec5.Value * trec3.Value
-        longueurmat.Text = tatie
+        longueur = trec5.Value * trec3.Value
+        longueurmat.Text = longueur
 
     End Sub
 
