@@ -125,7 +125,6 @@ Partial Public Class Form1
             e.Graphics.DrawString(CType(l1.Items(i), String), cc, br, f)
             e.Graphics.DrawString(CType(l2.Items(i), String), cc, br, f.X + a, f.Y)
             e.Graphics.DrawString(CType(l3.Items(i), String), cc, br, f.X + b, f.Y)
-            ' The + joins the item with the euro sign as text.
             e.Graphics.DrawString(l4.Items(i) + " €", cc, br, f.X + c, f.Y)
 
             e.Graphics.DrawLine(cr, f.X - 10, f.Y + 20, f.X + d, f.Y + 20)

@@ -1,10 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Short holds only -32768 to 32767. With VB's default overflow checking, assigning a larger
-    ''' value raises OverflowException.
-    ''' </summary>
     Private profcp As Short
     Private pch As Short
     Private nfichiers As Short
@@ -19,29 +15,16 @@ Partial Public Class Form1
     Friend nomprix(100, 1) As String
     Friend change As Short
     Private stoplicen As Short
-    ''' <summary>
-    ''' Single keeps about seven significant digits, which limits the precision of any result
-    ''' computed from this value.
-    ''' </summary>
     Private pi As Single
     Private licen As Short
 
 #Region " Windows Form Designer generated code "
 
-    ''' <summary>
-    ''' Windows Forms needs a single-threaded apartment. The clipboard, drag-and-drop and the common
-    ''' dialogs rely on COM and can fail without it.
-    ''' </summary>
     <STAThread()> _
     Public Shared Sub Main()
-        ' Run blocks until this form closes. Closing it ends the message loop and the program.
         System.Windows.Forms.Application.Run(New Form1())
     End Sub
 
-    ''' <summary>
-    ''' Every WithEvents control field stays Nothing until InitializeComponent runs, so no code may
-    ''' touch a control before that call.
-    ''' </summary>
     Public Sub New()
         MyBase.New()
 
@@ -54,25 +37,16 @@ Partial Public Class Form1
 
     'La méthode substituée Dispose du formulaire pour nettoyer la liste des composants.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' disposing is False when called from a finalizer. Managed objects such as components are
-        ' released only on the True path.
         If disposing Then
-            ' components stays Nothing when the designer created no container. This check avoids a
-            ' NullReferenceException in that case.
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If
         End If
-        ' This call runs on both paths, so the base form always releases its window handle.
         MyBase.Dispose(disposing)
     End Sub
 
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' WithEvents lets handlers bind through Handles clauses. Assigning a new object to one of
-    ''' these fields moves those handlers to it and detaches them from the old one.
-    ''' </summary>
     Friend WithEvents p1 As System.Windows.Forms.PictureBox
     Friend WithEvents p2 As System.Windows.Forms.PictureBox
     Friend WithEvents choix As System.Windows.Forms.PictureBox

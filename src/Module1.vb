@@ -1,5 +1,5 @@
 ''' <summary>
-''' Folder read by the licence check, which appends a backslash and the file name.
+''' Folder of biblio.txt and of the licence file; the code appends a backslash and the file name.
 ''' </summary>
 Module Module1
     Public cheminapply As String
